@@ -565,11 +565,11 @@ Public Class MadFoton2
         End If
     End Sub
 
-    Private Sub TextmmP_Enter1() Handles Textpp.Enter
+    Private Sub TextmmP_Enter1() Handles TextmmP.Enter
         TextmmP.SelectAll()
     End Sub
 
-    Private Sub TextmmP_Leave1(sender As Object, e As EventArgs)
+    Private Sub TextmmP_Leave1(sender As Object, e As EventArgs) Handles TextmmP.Leave
         flag = False
     End Sub
 
