@@ -35,16 +35,16 @@ Friend Class Arduino
     ''' The letters received so far, once none has come for a fifth of a second.
     ''' </summary>
     Public Function Letters() As String
-        Dim Before As String
-        Dim Now = Received.ToString()
+        Dim Before As String = Nothing
+        Dim Now As String
         Do
-            Before = Now
             Thread.Sleep(200)
             SyncLock Received
                 Now = Received.ToString()
             End SyncLock
-        Loop Until Now = Before
-        Return Now
+            If Now = Before Then Return Now
+            Before = Now
+        Loop
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -1,13 +1,5 @@
 Public Class SalvarCargarTests
 
-    ''' <summary>
-    ''' Opens Salvar/Cargar from the main window's button and returns it.
-    ''' </summary>
-    Private Function Open(Main As Global.MadFoton2.MadFoton2) As Global.MadFoton2.SalvarCargar
-        Main.BSaCa.PerformClick()
-        Return Global.MadFoton2.My.Forms.SalvarCargar
-    End Function
-
     <Fact>
     Public Sub OpensShowingTheTwelveSavedNamesAndCloses()
         Ui.Run(Sub()

@@ -64,6 +64,14 @@ Friend Module Ui
     End Function
 
     ''' <summary>
+    ''' Opens Salvar/Cargar from the main window's button and returns it.
+    ''' </summary>
+    Public Function Open(Main As Global.MadFoton2.MadFoton2) As Global.MadFoton2.SalvarCargar
+        Main.BSaCa.PerformClick()
+        Return Global.MadFoton2.My.Forms.SalvarCargar
+    End Function
+
+    ''' <summary>
     ''' Raises a control's event the way a user's action does, through its protected On method.
     ''' </summary>
     Public Sub Raise(Target As Control, OnMethod As String, Args As EventArgs)
