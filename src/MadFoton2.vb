@@ -25,7 +25,7 @@ Public Class MadFoton2
 
     '-------------------------------------------------MODO DE DISPARO-------------------------------------------------------
 
-    Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Long, ByVal dwExtraInfo As Long)
+    Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As IntPtr)
     Private Const KEYEVENTF_KEYUP = &H2
     Private Const KEYEVENTF_EXTENDEDKEY = &H1
 
@@ -767,6 +767,7 @@ Public Class MadFoton2
                 Else
                     TextDmm.Focus()
                     MsgBox("Falta Desplazamiento (mm)")
+                    Exit Sub
                 End If
                 ' Total travel = depth per frame × number of frames; for example, 0.05 × 40 = 2
                 ' mm.
@@ -802,6 +803,7 @@ Public Class MadFoton2
                 Else
                     TextNP.Focus()
                     MsgBox("Falta Nº de pasos")
+                    Exit Sub
                 End If
                 t4 = Val(Textnft.Text)
                 t8 = t3 * t4 'Calculo del DESPLAZAMIENTO TOTAL a partir de la multiplicación de la Profundidad de campo por el numero de fotogramas o disparos.
@@ -838,6 +840,7 @@ Public Class MadFoton2
                 Else
                     TextmmP.Focus()
                     MsgBox("Falta milimetros por paso")
+                    Exit Sub
                 End If
                 If Textnft.Text <> "0" And Textnft.Text <> "" Then
                     t4NP = Val(Textnft.Text)
@@ -881,6 +884,7 @@ Public Class MadFoton2
                 Else
                     TextDmm.Focus()
                     MsgBox("Falta mm de Desplazamiento")
+                    Exit Sub
                 End If
                 t8DT = Val(TextDT.Text)
                 t1DT = Val(TextDmm.Text)

@@ -6,9 +6,9 @@
 
 /* Pulsar_Tecla: a key press (dwFlags 0) or release (KEYEVENTF_KEYUP, 2) sent to the camera
    software. */
-int keybd_event(uint8_t bVk, uint8_t bScan, int64_t dwFlags, int64_t dwExtraInfo)
+int keybd_event(uint8_t bVk, uint8_t bScan, uint32_t dwFlags, uintptr_t dwExtraInfo)
 {
-    printf("keybd_event key=0x%02X flags=%lld\n", bVk, (long long)dwFlags);
+    printf("keybd_event key=0x%02X flags=%u\n", bVk, dwFlags);
     fflush(stdout);
     return 0;
 }

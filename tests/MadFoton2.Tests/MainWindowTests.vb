@@ -79,9 +79,13 @@ Public Class MainWindowTests
     <Fact>
     Public Sub CalculationsAskForTheValueTheyLack()
         For Each Missing In {({"TextmmP", "20", "0", "0.05", "2", "Falta milimetros por paso"}),
+                             ({"TextmmP", "0", "0.0025", "0.05", "2", "Falta Nº de pasos"}),
                              ({"TextDmm", "20", "0", "0.05", "2", "Falta milimetros por paso"}),
+                             ({"TextDmm", "0", "0.0025", "0", "2", "Falta Desplazamiento (mm)"}),
                              ({"TextNP", "0", "0.0025", "0.05", "2", "Falta Nº pasos"}),
-                             ({"TextDT", "20", "0.0025", "0.05", "0", "Falta Desplazamiento total"})}
+                             ({"TextNP", "20", "0", "0.05", "2", "Falta milimetros por paso"}),
+                             ({"TextDT", "20", "0.0025", "0.05", "0", "Falta Desplazamiento total"}),
+                             ({"TextDT", "20", "0.0025", "0", "2", "Falta mm de Desplazamiento"})}
             Dim Boxes = Ui.Run(Sub()
                                    Dim Main = Calculate(Missing(0), Missing(1), Missing(2), Missing(3), Missing(4))
                                    Assert.Equal("", Main.LabelNR.Text)
