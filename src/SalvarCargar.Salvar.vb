@@ -8,9 +8,6 @@ Partial Public Class SalvarCargar
     ''' unless that slot's name box has text.
     ''' </summary>
     Private Sub SalvarSCSC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalvarSCSC.Click
-        ' Holds the answer to the overwrite prompt. It is read only right after the prompt, in the
-        ' same branch.
-        Dim Acuerdo As String
         ' The radio buttons are tested in order from 1 to 12 in one ElseIf chain. If more than one
         ' were checked, the lowest-numbered one would be saved and the others ignored.
         If RadioBSCM1.Checked = True Then
@@ -23,13 +20,11 @@ Partial Public Class SalvarCargar
                 ' occupied and asks before it is overwritten.
                 If Not My.Settings.Nombre1 = "" Then
 
-                    ' Style 4 shows Yes and No buttons, and 6 is the value MsgBox returns for Yes.
                     ' The prompt does not say which slot is meant, so the checked radio button is
                     ' the only sign of what will be replaced.
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
                     ' Any answer other than Yes writes nothing, and the stored preset keeps its
                     ' old name and values.
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         ' These seventeen assignments are the whole content of a preset. The same
                         ' list appears again in the empty-slot branch and in every one of the
                         ' twelve slots. A field added or renamed here must change in all
@@ -64,13 +59,13 @@ Partial Public Class SalvarCargar
                         ' Save writes all user-scoped settings at once, so any other setting
                         ' already changed in memory is persisted together with this preset.
                         My.Settings.Save()
-                        ' Style 64 shows the information icon with an OK button. The slot number
-                        ' in this message must match the suffix of the settings written above it.
-                        MsgBox("Datos salvados en Configuración 1", 64, "Realizado")
+                        ' The slot number in this message must match the suffix of the settings
+                        ' written above it.
+                        MsgBox("Datos salvados en Configuración 1", MsgBoxStyle.Information, "Realizado")
 
                     Else
                         ' Shown for No. Slot 1 is left exactly as it was.
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
                 Else
                     ' Slot 1 has no stored name, so it is written without asking. This list must
@@ -93,12 +88,12 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf1 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre1 = TextSC1.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 1", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 1", MsgBoxStyle.Information, "Realizado")
 
                 End If
             Else
                 ' Reached when slot 1 is checked but its name box is empty. No setting is written.
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
 
@@ -112,10 +107,9 @@ Partial Public Class SalvarCargar
                 ' Whether slot 2 is occupied is decided by Nombre2 alone.
                 If Not My.Settings.Nombre2 = "" Then
 
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
                     ' An overwrite replaces every field of the slot with the current values.
                     ' Nothing from the old preset is kept or merged.
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         My.Settings.CboPuertos2 = MadFoton2.CboPuertos.Text
                         My.Settings.CheckHAd2 = MadFoton2.CheckHAd.Checked
                         My.Settings.TextNP2 = MadFoton2.TextNP.Text
@@ -139,10 +133,10 @@ Partial Public Class SalvarCargar
                         ' skipped, but the values already assigned stay in memory for the rest of
                         ' the session.
                         My.Settings.Save()
-                        MsgBox("Datos salvados en Configuración 2", 64, "Realizado")
+                        MsgBox("Datos salvados en Configuración 2", MsgBoxStyle.Information, "Realizado")
 
                     Else
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
 
                 Else
@@ -167,11 +161,11 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf2 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre2 = TextSC2.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 2", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 2", MsgBoxStyle.Information, "Realizado")
 
                 End If
             Else
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
 
@@ -182,8 +176,7 @@ Partial Public Class SalvarCargar
                 ' Occupancy of slot 3 depends only on Nombre3.
                 If Not My.Settings.Nombre3 = "" Then
 
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         My.Settings.CboPuertos3 = MadFoton2.CboPuertos.Text
                         My.Settings.CheckHAd3 = MadFoton2.CheckHAd.Checked
                         My.Settings.TextNP3 = MadFoton2.TextNP.Text
@@ -203,10 +196,10 @@ Partial Public Class SalvarCargar
                         ' Saving sets the name last, the same way as in the other slots.
                         My.Settings.Nombre3 = TextSC3.Text
                         My.Settings.Save()
-                        MsgBox("Datos salvados en Configuración 3", 64, "Realizado")
+                        MsgBox("Datos salvados en Configuración 3", MsgBoxStyle.Information, "Realizado")
 
                     Else
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
                 Else
                     My.Settings.CboPuertos3 = MadFoton2.CboPuertos.Text
@@ -227,11 +220,11 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf3 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre3 = TextSC3.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 3", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 3", MsgBoxStyle.Information, "Realizado")
 
                 End If
             Else
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
 
@@ -242,8 +235,7 @@ Partial Public Class SalvarCargar
                 ' name.
                 If Not My.Settings.Nombre4 = "" Then
 
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         My.Settings.CboPuertos4 = MadFoton2.CboPuertos.Text
                         My.Settings.CheckHAd4 = MadFoton2.CheckHAd.Checked
                         My.Settings.TextNP4 = MadFoton2.TextNP.Text
@@ -262,10 +254,10 @@ Partial Public Class SalvarCargar
                         My.Settings.Texttaf4 = MadFoton2.Texttaf.Text
                         My.Settings.Nombre4 = TextSC4.Text
                         My.Settings.Save()
-                        MsgBox("Datos salvados en Configuración 4", 64, "Realizado")
+                        MsgBox("Datos salvados en Configuración 4", MsgBoxStyle.Information, "Realizado")
 
                     Else
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
                 Else
 
@@ -287,11 +279,11 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf4 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre4 = TextSC4.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 4", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 4", MsgBoxStyle.Information, "Realizado")
                 End If
 
             Else
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
 
@@ -301,8 +293,7 @@ Partial Public Class SalvarCargar
 
                 If Not My.Settings.Nombre5 = "" Then
 
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         My.Settings.CboPuertos5 = MadFoton2.CboPuertos.Text
                         My.Settings.CheckHAd5 = MadFoton2.CheckHAd.Checked
                         My.Settings.TextNP5 = MadFoton2.TextNP.Text
@@ -321,10 +312,10 @@ Partial Public Class SalvarCargar
                         My.Settings.Texttaf5 = MadFoton2.Texttaf.Text
                         My.Settings.Nombre5 = TextSC5.Text
                         My.Settings.Save()
-                        MsgBox("Datos salvados en Configuración 5", 64, "Realizado")
+                        MsgBox("Datos salvados en Configuración 5", MsgBoxStyle.Information, "Realizado")
 
                     Else
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
                 Else
                     My.Settings.CboPuertos5 = MadFoton2.CboPuertos.Text
@@ -345,11 +336,11 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf5 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre5 = TextSC5.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 5", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 5", MsgBoxStyle.Information, "Realizado")
 
                 End If
             Else
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
 
@@ -360,8 +351,7 @@ Partial Public Class SalvarCargar
 
                 If Not My.Settings.Nombre6 = "" Then
 
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         My.Settings.CboPuertos6 = MadFoton2.CboPuertos.Text
                         My.Settings.CheckHAd6 = MadFoton2.CheckHAd.Checked
                         My.Settings.TextNP6 = MadFoton2.TextNP.Text
@@ -380,10 +370,10 @@ Partial Public Class SalvarCargar
                         My.Settings.Texttaf6 = MadFoton2.Texttaf.Text
                         My.Settings.Nombre6 = TextSC6.Text
                         My.Settings.Save()
-                        MsgBox("Datos salvados en Configuración 6", 64, "Realizado")
+                        MsgBox("Datos salvados en Configuración 6", MsgBoxStyle.Information, "Realizado")
 
                     Else
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
 
                 Else
@@ -405,11 +395,11 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf6 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre6 = TextSC6.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 6", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 6", MsgBoxStyle.Information, "Realizado")
 
                 End If
             Else
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
 
@@ -420,8 +410,7 @@ Partial Public Class SalvarCargar
 
                 If Not My.Settings.Nombre7 = "" Then
 
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         My.Settings.CboPuertos7 = MadFoton2.CboPuertos.Text
                         My.Settings.CheckHAd7 = MadFoton2.CheckHAd.Checked
                         My.Settings.TextNP7 = MadFoton2.TextNP.Text
@@ -440,9 +429,9 @@ Partial Public Class SalvarCargar
                         My.Settings.Texttaf7 = MadFoton2.Texttaf.Text
                         My.Settings.Nombre7 = TextSC7.Text
                         My.Settings.Save()
-                        MsgBox("Datos salvados en Configuración 7", 64, "Realizado")
+                        MsgBox("Datos salvados en Configuración 7", MsgBoxStyle.Information, "Realizado")
                     Else
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
 
                 Else
@@ -464,11 +453,11 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf7 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre7 = TextSC7.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 7", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 7", MsgBoxStyle.Information, "Realizado")
 
                 End If
             Else
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
 
@@ -479,8 +468,7 @@ Partial Public Class SalvarCargar
 
                 If Not My.Settings.Nombre8 = "" Then
 
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         My.Settings.CboPuertos8 = MadFoton2.CboPuertos.Text
                         My.Settings.CheckHAd8 = MadFoton2.CheckHAd.Checked
                         My.Settings.TextNP8 = MadFoton2.TextNP.Text
@@ -499,9 +487,9 @@ Partial Public Class SalvarCargar
                         My.Settings.Texttaf8 = MadFoton2.Texttaf.Text
                         My.Settings.Nombre8 = TextSC8.Text
                         My.Settings.Save()
-                        MsgBox("Datos salvados en Configuración 8", 64, "Realizado")
+                        MsgBox("Datos salvados en Configuración 8", MsgBoxStyle.Information, "Realizado")
                     Else
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
                 Else
                     My.Settings.CboPuertos8 = MadFoton2.CboPuertos.Text
@@ -522,11 +510,11 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf8 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre8 = TextSC8.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 8", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 8", MsgBoxStyle.Information, "Realizado")
 
                 End If
             Else
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
 
@@ -537,8 +525,7 @@ Partial Public Class SalvarCargar
 
                 If Not My.Settings.Nombre9 = "" Then
 
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         My.Settings.CboPuertos9 = MadFoton2.CboPuertos.Text
                         My.Settings.CheckHAd9 = MadFoton2.CheckHAd.Checked
                         My.Settings.TextNP9 = MadFoton2.TextNP.Text
@@ -557,9 +544,9 @@ Partial Public Class SalvarCargar
                         My.Settings.Texttaf9 = MadFoton2.Texttaf.Text
                         My.Settings.Nombre9 = TextSC9.Text
                         My.Settings.Save()
-                        MsgBox("Datos salvados en Configuración 9", 64, "Realizado")
+                        MsgBox("Datos salvados en Configuración 9", MsgBoxStyle.Information, "Realizado")
                     Else
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
                 Else
                     My.Settings.CboPuertos9 = MadFoton2.CboPuertos.Text
@@ -580,10 +567,10 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf9 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre9 = TextSC9.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 9", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 9", MsgBoxStyle.Information, "Realizado")
                 End If
             Else
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
 
@@ -596,8 +583,7 @@ Partial Public Class SalvarCargar
 
                 If Not My.Settings.Nombre10 = "" Then
 
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         My.Settings.CboPuertos10 = MadFoton2.CboPuertos.Text
                         My.Settings.CheckHAd10 = MadFoton2.CheckHAd.Checked
                         My.Settings.TextNP10 = MadFoton2.TextNP.Text
@@ -616,10 +602,10 @@ Partial Public Class SalvarCargar
                         My.Settings.Texttaf10 = MadFoton2.Texttaf.Text
                         My.Settings.Nombre10 = TextSC10.Text
                         My.Settings.Save()
-                        MsgBox("Datos salvados en Configuración 10", 64, "Realizado")
+                        MsgBox("Datos salvados en Configuración 10", MsgBoxStyle.Information, "Realizado")
 
                     Else
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
                 Else
                     My.Settings.CboPuertos10 = MadFoton2.CboPuertos.Text
@@ -640,11 +626,11 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf10 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre10 = TextSC10.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 10", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 10", MsgBoxStyle.Information, "Realizado")
 
                 End If
             Else
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
 
@@ -655,8 +641,7 @@ Partial Public Class SalvarCargar
 
                 If Not My.Settings.Nombre11 = "" Then
 
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         My.Settings.CboPuertos11 = MadFoton2.CboPuertos.Text
                         My.Settings.CheckHAd11 = MadFoton2.CheckHAd.Checked
                         My.Settings.TextNP11 = MadFoton2.TextNP.Text
@@ -675,9 +660,9 @@ Partial Public Class SalvarCargar
                         My.Settings.Texttaf11 = MadFoton2.Texttaf.Text
                         My.Settings.Nombre11 = TextSC11.Text
                         My.Settings.Save()
-                        MsgBox("Datos salvados en Configuración 11", 64, "Realizado")
+                        MsgBox("Datos salvados en Configuración 11", MsgBoxStyle.Information, "Realizado")
                     Else
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
                 Else
                     My.Settings.CboPuertos11 = MadFoton2.CboPuertos.Text
@@ -698,10 +683,10 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf11 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre11 = TextSC11.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 11", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 11", MsgBoxStyle.Information, "Realizado")
                 End If
             Else
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
         ElseIf RadioBSCM12.Checked = True Then
@@ -711,8 +696,7 @@ Partial Public Class SalvarCargar
 
                 If Not My.Settings.Nombre12 = "" Then
 
-                    Acuerdo = (MsgBox("¿Sobreescribir configuración guardada?", 4, "ESTA SEGURO ?"))
-                    If Acuerdo = 6 Then
+                    If MsgBox("¿Sobreescribir configuración guardada?", MsgBoxStyle.YesNo, "ESTA SEGURO ?") = MsgBoxResult.Yes Then
                         My.Settings.CboPuertos12 = MadFoton2.CboPuertos.Text
                         My.Settings.CheckHAd12 = MadFoton2.CheckHAd.Checked
                         My.Settings.TextNP12 = MadFoton2.TextNP.Text
@@ -731,9 +715,9 @@ Partial Public Class SalvarCargar
                         My.Settings.Texttaf12 = MadFoton2.Texttaf.Text
                         My.Settings.Nombre12 = TextSC12.Text
                         My.Settings.Save()
-                        MsgBox("Datos salvados en Configuración 12", 64, "Realizado")
+                        MsgBox("Datos salvados en Configuración 12", MsgBoxStyle.Information, "Realizado")
                     Else
-                        MsgBox("Cancelado", 64, "Cancelado")
+                        MsgBox("Cancelado", MsgBoxStyle.Information, "Cancelado")
                     End If
 
                 Else
@@ -755,17 +739,17 @@ Partial Public Class SalvarCargar
                     My.Settings.Texttaf12 = MadFoton2.Texttaf.Text
                     My.Settings.Nombre12 = TextSC12.Text
                     My.Settings.Save()
-                    MsgBox("Datos salvados en Configuración 12", 64, "Realizado")
+                    MsgBox("Datos salvados en Configuración 12", MsgBoxStyle.Information, "Realizado")
                 End If
             Else
-                MsgBox("Falta nombre da la Configuración", 64, "Aviso")
+                MsgBox("Falta nombre da la Configuración", MsgBoxStyle.Information, "Aviso")
 
             End If
 
         Else
             ' Reached only when none of the twelve radio buttons is checked. No setting is
             ' written, and no name box is read.
-            MsgBox("Ninguna configuración marcada", 64, "Aviso")
+            MsgBox("Ninguna configuración marcada", MsgBoxStyle.Information, "Aviso")
 
         End If
 
