@@ -46,7 +46,7 @@ Public Class MadFoton2
     ''' value and maximum are left as they are.
     ''' </summary>
     Private Shared Sub ChangeProgBarColor(ProgressBar_name As ProgressBar, ProgressBar_Color As ProgressBarColor)
-        SendMessage(ProgressBar_name.Handle, &H410, CInt(ProgressBar_Color), 0)
+        SendMessage(ProgressBar_name.Handle, &H410, ProgressBar_Color, 0)
     End Sub
 
     <System.Runtime.InteropServices.DllImport("user32.dll", CharSet:=System.Runtime.InteropServices.CharSet.Auto, SetLastError:=True)>
@@ -930,7 +930,6 @@ Public Class MadFoton2
         Dim TpP As Single
         Dim V As Single
         Dim i As Single
-        Dim Vp As Single
         Dim nf As Single
         Dim nft As Single
         Dim tpsd As Single
@@ -1043,7 +1042,7 @@ Public Class MadFoton2
                                         TextBoxfr.Text = TextBoxfr.Text + 1
                                         ProgressBar1.Increment(1)      'Aumenta la barra en 1 al ejecutar esta parte del programa.
                                         Porcent = ProgressBar1.Value
-                                        porcentaje.Text = CStr(CDbl(Porcent / nft).ToString("0.0%"))
+                                        porcentaje.Text = CDbl(Porcent / nft).ToString("0.0%")
 
                                         If C1 = "F6" Then
                                             ' SendKeys delivers F6 to whichever window has the
@@ -1051,19 +1050,17 @@ Public Class MadFoton2
                                             SendKeys.Send("{F6}")    'Pula la tecla, aqui el problema viene si no tenemos activo la aplicación
                                             'al que se lo envia.
                                         ElseIf C1 = "F7" Then
-                                            ' Each code passed to Pulsar_Tecla pairs with the key
-                                            ' name tested in its branch, here F7.
-                                            Pulsar_Tecla(&H76)        'Pula la tecla, es la apropiada, aunque se puede usar la anterior.
+                                            Pulsar_Tecla(Keys.F7)        'Pula la tecla, es la apropiada, aunque se puede usar la anterior.
                                         ElseIf C1 = "F8" Then
-                                            Pulsar_Tecla(&H77)
+                                            Pulsar_Tecla(Keys.F8)
                                         ElseIf C1 = "F9" Then
-                                            Pulsar_Tecla(&H78)
+                                            Pulsar_Tecla(Keys.F9)
                                         ElseIf C1 = "F10" Then
-                                            Pulsar_Tecla(&H79)
+                                            Pulsar_Tecla(Keys.F10)
                                         ElseIf C1 = "F11" Then
-                                            Pulsar_Tecla(&H7A)
+                                            Pulsar_Tecla(Keys.F11)
                                         ElseIf C1 = "F12" Then
-                                            Pulsar_Tecla(&H7B)
+                                            Pulsar_Tecla(Keys.F12)
                                         End If
                                     Else                          'si no hay tecla asignada avisa del error y para el proceso.
                                         MessageBox.Show("Selecciona Tecla de disparo")
@@ -1091,7 +1088,7 @@ Public Class MadFoton2
                                         TextBoxfr.Text = TextBoxfr.Text + 1  'incremento de la variable por cada foto.
                                         ProgressBar1.Increment(1)       'Barra de progreso seran tantos cuanto pasos.
                                         Porcent = ProgressBar1.Value    'Porcentaje mostrado.
-                                        porcentaje.Text = CStr(CDbl(Porcent / nft).ToString("0.0%"))
+                                        porcentaje.Text = CDbl(Porcent / nft).ToString("0.0%")
                                         My.Application.DoEvents()
 
                                         SpPuertos.DiscardOutBuffer()
@@ -1115,7 +1112,7 @@ Public Class MadFoton2
                                         TextBoxfr.Text = TextBoxfr.Text + 1  'incremento de la variable por cada foto.
                                         ProgressBar1.Increment(1)          'diferencial para la progress Bar
                                         Porcent = ProgressBar1.Value       'Porcentajes de avance en la barra.
-                                        porcentaje.Text = CStr(CDbl(Porcent / nft).ToString("0.0%"))
+                                        porcentaje.Text = CDbl(Porcent / nft).ToString("0.0%")
 
                                         Thread.Sleep(Tiemporet)       'tiempo de espera entre la captura de foto y el movimiento-
 
