@@ -24,14 +24,4 @@ Partial Public Class SalvarCargar
 
     End Sub
 
-    Public Class LoadHelper
-
-        Public Sub New()
-        End Sub
-
-        Private Sub SalvarCargar_Load()
-        End Sub
-
-    End Class
-
 End Class
